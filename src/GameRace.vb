@@ -7,6 +7,7 @@ Public Class GameRace
     Private Sub GameRace_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
 
         My.Computer.Audio.Play(My.Resources.torvotrasYOUWIN_6, AudioPlayMode.BackgroundLoop)
+        Randomize()
         Me.ShowIcon = True
         Me.Icon = My.Resources.insticon
         Speed = 3
@@ -61,6 +62,8 @@ Public Class GameRace
         Replay_Game.Visible = True
         End_game.Visible = True
         GameRoad.Stop()
+        Left_mover.Stop()
+        Right_mover.Stop()
         carenemy1_mover.Stop()
         carenemy2_mover.Stop()
         carenemy3_mover.Stop()
@@ -110,7 +113,7 @@ Public Class GameRace
         carenemy1.Top += Speed / 2
         If carenemy1.Top >= Me.Height Then
             Score += 1
-            score_txt.Text = "Score" & Score
+            score_txt.Text = "Score " & Score
             ' Respawns 0 to 150 pixels plus its own height above the top edge, in lane x 0 to 70.
             carenemy1.Top = -(Math.Ceiling(Rnd() * 150) + carenemy1.Height)
             carenemy1.Left = Math.Ceiling(Rnd() * 70) + 0
@@ -122,7 +125,7 @@ Public Class GameRace
         carenemy2.Top += Speed
         If carenemy2.Top >= Me.Height Then
             Score += 1
-            score_txt.Text = "Score" & Score
+            score_txt.Text = "Score " & Score
             carenemy2.Top = -(Math.Ceiling(Rnd() * 150) + carenemy2.Height)
             carenemy2.Left = Math.Ceiling(Rnd() * 70) + 100
         End If
@@ -132,7 +135,7 @@ Public Class GameRace
         carenemy3.Top += Speed * 3 / 2
         If carenemy3.Top >= Me.Height Then
             Score += 1
-            score_txt.Text = "Score" & Score
+            score_txt.Text = "Score " & Score
             carenemy3.Top = -(Math.Ceiling(Rnd() * 150) + carenemy3.Height)
             carenemy3.Left = Math.Ceiling(Rnd() * 70) + 211
         End If
@@ -140,9 +143,16 @@ Public Class GameRace
 
     Private Sub Replay_Game_Click(sender As System.Object, e As System.EventArgs) Handles Replay_Game.Click
         Score = 0
-        ' InitializeComponent builds new controls and timers, so Load must run again to refill
-        ' road with the new boxes and reset Speed to 3.
+        ' The old controls, their car images and timers are disposed. InitializeComponent builds new
+        ' ones, so Load must run again to refill road with the new boxes and reset Speed to 3.
+        Dim oldControls(Me.Controls.Count - 1) As Control
+        Me.Controls.CopyTo(oldControls, 0)
         Me.Controls.Clear()
+        For Each oldControl As Control In oldControls
+            oldControl.BackgroundImage?.Dispose()
+            oldControl.Dispose()
+        Next
+        components.Dispose()
         Me.InitializeComponent()
         GameRace_Load(e, e)
 

@@ -24,7 +24,7 @@ Public Class GameRaceTests
             Assert.False(race.Left_mover.Enabled)
 
             PassEnemies(race, 1)
-            Assert.Equal("Score1", race.score_txt.Text)
+            Assert.Equal("Score 1", race.score_txt.Text)
             Assert.InRange(race.carenemy2.Bottom, -150, 0)
             Assert.InRange(race.carenemy2.Left, 100, 170)
         End Using
@@ -48,7 +48,7 @@ Public Class GameRaceTests
             Tick(race.GameRoad)
             Assert.Equal("Speed 3", race.speed_txt.Text)
             PassEnemies(race, 1)
-            Assert.Equal("Score1", race.score_txt.Text)
+            Assert.Equal("Score 1", race.score_txt.Text)
         End Using
     End Sub
 
